@@ -1,0 +1,159 @@
+Public Class Addition14
+    Dim MyRand As New Random
+    Dim Random As Integer
+
+
+    Private Sub Addition14_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.WindowState = FormWindowState.Maximized
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+        Addition3.Hide()
+        Addition4.Hide()
+        Addition5.Hide()
+        Addition6.Hide()
+        Addition7.Hide()
+        Addition8.Hide()
+        Addition9.Hide()
+        Addition10.Hide()
+        Addition11.Hide()
+        Addition12.Hide()
+        Addition13.Hide()
+        Addition15.Hide()
+        Addition16.Hide()
+        Addition17.Hide()
+        Addition18.Hide()
+        Addition19.Hide()
+        Addition20.Hide()
+        Addition21.Hide()
+        Addition22.Hide()
+        Addition23.Hide()
+        Addition24.Hide()
+        Addition25.Hide()
+        Addition26.Hide()
+        Addition27.Hide()
+        Addition28.Hide()
+        Addition29.Hide()
+        Addition30.Hide()
+        Addition31.Hide()
+        Addition32.Hide()
+        Addition33.Hide()
+        Addition40.Hide()
+        Addition50.Hide()
+        Addition60.Hide()
+        Addition70.Hide()
+        Addition80.Hide()
+        Addition90.Hide()
+        Addition100.Hide()
+        Addition110.Hide()
+        Addition120.Hide()
+        Addition1000.Hide()
+        Addition2000.Hide()
+        Addition3000.Hide()
+        Addition4000.Hide()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Counts down once a second from 90; when the text reaches exactly "0" the timer stops and
+        ' Next is disabled.
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+        ' Start stays disabled for the whole run; only Reset enables it again.
+        StartButton.Enabled = False
+
+        ' This compares the raw text, so an answer with a leading zero or a space counts as wrong.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            ' The counter lives only in the label text; VB turns it into a number, adds one and
+            ' writes it back.
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
+            Dim WrongAnswerSoundPlayer As New System.Media.SoundPlayer
+            WrongAnswerSoundPlayer.SoundLocation = "C:\Users\SampleUser\Desktop\Randomize24.wav"
+            WrongAnswerSoundPlayer.Load()
+            WrongAnswerSoundPlayer.Play()
+        End If
+
+        ' Only the cross matching the current mistake count is shown; earlier crosses stay visible
+        ' from earlier answers.
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+        End If
+
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+        End If
+
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+        End If
+
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+        End If
+
+        ' The handler does not return after handing off to practice, so the score check and a new
+        ' question still run on the hidden form.
+        If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
+
+        End If
+
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+            MsgBox("Level complete please go to next level")
+            Addition15.Show()
+            Me.Hide()
+        End If
+
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+        ' Random.Next excludes its upper bound, so each number drawn here is 0 to 13, never 14.
+        Label1.Text = MyRand.Next(0, 14).ToString
+        Label3.Text = MyRand.Next(0, 14).ToString
+        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        UserAnswerTextBox.Text = ""
+
+    End Sub
+
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+        Multiplication.Close()
+        TimerTextBox1.Enabled = False
+        Timer1.Start()
+        ButtonNext.Enabled = True
+        StartButton.Enabled = False
+        Label1.Text = MyRand.Next(0, 14).ToString
+        Label3.Text = MyRand.Next(0, 14).ToString
+        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+
+    End Sub
+
+    ''' <summary>
+    ''' Reset does not draw new numbers; pressing Start does that.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "90"
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+        StartButton.Enabled = True
+        Timer1.Stop()
+    End Sub
+End Class

@@ -1,0 +1,181 @@
+Public Class Addition2000
+    Dim MyRand As New Random()
+    Dim Random As Integer
+
+    Private Sub Addition2000_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        WindowState = FormWindowState.Maximized
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+        Addition3.Hide()
+        Addition4.Hide()
+        Addition5.Hide()
+        Addition6.Hide()
+        Addition7.Hide()
+        Addition8.Hide()
+        Addition9.Hide()
+        Addition10.Hide()
+        Addition11.Hide()
+        Addition12.Hide()
+        Addition13.Hide()
+        Addition14.Hide()
+        Addition15.Hide()
+        Addition16.Hide()
+        Addition17.Hide()
+        Addition18.Hide()
+        Addition19.Hide()
+        Addition20.Hide()
+        Addition21.Hide()
+        Addition22.Hide()
+        Addition23.Hide()
+        Addition24.Hide()
+        Addition25.Hide()
+        Addition26.Hide()
+        Addition27.Hide()
+        Addition28.Hide()
+        Addition29.Hide()
+        Addition30.Hide()
+        Addition31.Hide()
+        Addition32.Hide()
+        Addition33.Hide()
+
+        Addition40.Hide()
+        Addition50.Hide()
+        Addition60.Hide()
+        Addition70.Hide()
+        Addition80.Hide()
+        Addition90.Hide()
+
+        Addition100.Hide()
+        Addition110.Hide()
+        Addition120.Hide()
+
+        Addition1000.Hide()
+
+        Addition3000.Hide()
+        Addition4000.Hide()
+
+    End Sub
+
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+        StartButton.Enabled = False
+
+        ' This compares text, so the answer must match exactly; 0012 or a blank box counts as a
+        ' mistake.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            ' The label text is turned into a number for the addition, so a score of 3 becomes 4.
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
+
+            Dim MyPlayer As New System.Media.SoundPlayer
+            MyPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            MyPlayer.Load()
+            MyPlayer.Play()
+        End If
+
+        ' Each mistake shows one more cross, matching the new count.
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+        End If
+
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+        End If
+
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+        End If
+
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+        End If
+
+        If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
+        End If
+
+        ' This runs before the next question is drawn, so the twentieth right answer ends the
+        ' level at once.
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+            MsgBox("Wow you are an addition master keep it up")
+
+            Addition3000.Show()
+            Me.Hide()
+        End If
+
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+
+        ' Next excludes its upper bound, so each number is 0 to 1999 and the sum is at most 3998.
+        Label1.Text = MyRand.Next(0, 2000).ToString
+        Label3.Text = MyRand.Next(0, 2000).ToString
+
+
+        ' CDbl makes the plus sign add numbers instead of joining text, so labels 5 and 7 give 12,
+        ' not 57.
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+
+
+
+
+        UserAnswerTextBox.Text = ""
+
+    End Sub
+
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+
+        TimerTextBox1.Enabled = False
+        Timer1.Start()
+        ButtonNext.Enabled = True
+        StartButton.Enabled = False
+
+        Label1.Text = MyRand.Next(0, 2000).ToString
+        Label3.Text = MyRand.Next(0, 2000).ToString
+
+
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+
+
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' The timer ticks every 1000 ms, so counting down from 100 takes 100 seconds.
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Reset leaves the clock stopped, so Start must be pressed to begin again.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "100"
+
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+        StartButton.Enabled = True
+        Timer1.Stop()
+
+    End Sub
+End Class

@@ -1,0 +1,263 @@
+Public Class Addition28
+
+    Dim MyRand As New Random
+
+    Dim Random As Integer
+
+
+
+    Private Sub Addition28_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.WindowState = FormWindowState.Maximized
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+
+        Addition3.Hide()
+
+
+        Addition4.Hide()
+
+
+        Addition5.Hide()
+
+
+        Addition6.Hide()
+
+        Addition7.Hide()
+
+
+        Addition8.Hide()
+
+
+        Addition9.Hide()
+
+
+        Addition10.Hide()
+
+        Addition11.Hide()
+
+
+        Addition12.Hide()
+
+
+        Addition13.Hide()
+
+
+        Addition14.Hide()
+
+        Addition15.Hide()
+
+
+        Addition16.Hide()
+
+
+        Addition17.Hide()
+
+
+        Addition18.Hide()
+
+        Addition19.Hide()
+
+
+        Addition20.Hide()
+
+        Addition21.Hide()
+
+
+        Addition22.Hide()
+
+
+        Addition23.Hide()
+
+
+        Addition24.Hide()
+
+
+        Addition25.Hide()
+
+
+        Addition26.Hide()
+
+
+        Addition27.Hide()
+
+
+        Addition29.Hide()
+
+        Addition30.Hide()
+
+        Addition31.Hide()
+
+        Addition32.Hide()
+
+        Addition33.Hide()
+
+        Addition40.Hide()
+
+        Addition50.Hide()
+
+        Addition60.Hide()
+
+        Addition70.Hide()
+
+        Addition80.Hide()
+
+        Addition90.Hide()
+
+        Addition100.Hide()
+
+        Addition110.Hide()
+
+        Addition120.Hide()
+
+        Addition1000.Hide()
+
+        Addition2000.Hide()
+
+        Addition3000.Hide()
+
+        Addition4000.Hide()
+    End Sub
+
+    Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
+
+
+
+        StartButton.Enabled = False
+
+        ' The answer is compared as text, so it must match the digits exactly; "07" or " 7" counts
+        ' as wrong.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            ' "3" + 1 converts to 4, then back to "4".
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
+            Dim My_Sound As New System.Media.SoundPlayer
+            My_Sound.SoundLocation = "C:\Users\Pupil\Desktop\Randomize24.wav"
+            ' Load blocks until the file is read; Play then runs without waiting.
+            My_Sound.Load()
+            My_Sound.Play()
+
+        End If
+
+        ' These checks run after the count is raised, so the Nth mistake reveals the Nth mark; the
+        ' fifth also leaves this screen.
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+
+        End If
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+
+        End If
+        If IncorrectAnswers.Text = "5" Then
+
+
+            Label13.Show()
+            Timer1.Stop()
+            Call PracticeMakesPerfect.Show()
+            Me.Hide()
+        End If
+
+        ' This is checked before a new pair is drawn, so the twentieth correct answer ends the
+        ' level.
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+
+            MsgBox(("Level complete please go to next level"))
+
+            Call Addition29.Show()
+            Me.Hide()
+
+
+        End If
+
+
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+
+        ' Next(0, 28) excludes 28, so each number is 0 to 27 and the sum is 0 to 54.
+        Label1.Text = MyRand.Next(0, 28).ToString
+
+        Label3.Text = MyRand.Next(0, 28).ToString
+
+
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+
+
+
+        UserAnswerTextBox.Text = ""
+
+    End Sub
+
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' The text is converted to a number and back each tick; Interval is 1000, so 90 gives a
+        ' 90-second drill.
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+
+
+            ButtonNext.Enabled = False
+
+        End If
+    End Sub
+
+    Private Sub StartButton_Click(sender As Object, e As EventArgs) Handles StartButton.Click
+
+        Call Multiplication.Close()
+
+
+        TimerTextBox1.Enabled = False
+
+        Timer1.Start()
+
+        ButtonNext.Enabled = True
+
+        StartButton.Enabled = False
+
+
+        Label1.Text = MyRand.Next(0, 28).ToString
+
+
+
+        Label3.Text = MyRand.Next(0, 28).ToString
+
+
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "90"
+
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+        StartButton.Enabled = True
+
+        ' Reset draws no new pair; Start must be pressed, and it sets the first answer.
+        Timer1.Stop()
+
+    End Sub
+End Class

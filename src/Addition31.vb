@@ -1,0 +1,162 @@
+Public Class Addition31
+    Dim MyRand As New Random
+    Dim Random As Integer
+    Private Sub Addition31_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        WindowState = FormWindowState.Maximized
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+
+        ' Hides the other addition level forms while this level is open.
+        Addition3.Hide()
+        Addition4.Hide()
+        Addition5.Hide()
+        Addition6.Hide()
+        Addition7.Hide()
+        Addition8.Hide()
+        Addition9.Hide()
+        Addition10.Hide()
+        Addition11.Hide()
+        Addition12.Hide()
+        Addition13.Hide()
+        Addition14.Hide()
+        Addition15.Hide()
+        Addition16.Hide()
+        Addition17.Hide()
+        Addition18.Hide()
+        Addition19.Hide()
+        Addition20.Hide()
+        Addition21.Hide()
+        Addition22.Hide()
+        Addition23.Hide()
+        Addition24.Hide()
+        Addition25.Hide()
+        Addition26.Hide()
+        Addition27.Hide()
+        Addition28.Hide()
+        Addition29.Hide()
+        Addition30.Hide()
+        Addition32.Hide()
+        Addition33.Hide()
+        Addition40.Hide()
+        Addition50.Hide()
+        Addition60.Hide()
+        Addition70.Hide()
+        Addition80.Hide()
+        Addition90.Hide()
+        Addition100.Hide()
+        Addition110.Hide()
+        Addition120.Hide()
+        Addition1000.Hide()
+        Addition2000.Hide()
+        Addition3000.Hide()
+        Addition4000.Hide()
+
+    End Sub
+
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+        StartButton.Enabled = False
+        ' The texts are compared exactly, so an empty box, spaces or a leading zero such as "07"
+        ' count as wrong.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            ' The label text is converted to a number, incremented and written back, e.g. "3"
+            ' becomes "4".
+            IAmScore.Text += 1
+        Else
+            IncorrectAnswers.Text += 1
+            'sound play button
+            Dim player As New Media.SoundPlayer
+            player.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            player.Load()
+            player.Play()
+
+        End If
+
+        ' Each wrong answer reveals one more X, and the fifth ends the level.
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+        End If
+
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+        End If
+
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+        End If
+
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+        End If
+
+        If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
+        End If
+
+
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+            MsgBox("Level complete please go to next level")
+            Addition32.Show()
+            Me.Hide()
+        End If
+
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+        ' Next(0, 31) excludes 31, so each number is 0 to 30 and sums run from 0 to 60.
+        Label1.Text = MyRand.Next(0, 31).ToString
+        Label3.Text = MyRand.Next(0, 31).ToString
+        ' The sum is stored only after the new pair is drawn, because the check above must compare
+        ' against the previous question's answer first.
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+        UserAnswerTextBox.Text = ""
+
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' The interval is 1000 ms, so the 90 in the box counts down about once a second.
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+        Multiplication.Close()
+        TimerTextBox1.Enabled = False
+        Timer1.Start()
+        ButtonNext.Enabled = True
+        StartButton.Enabled = False
+
+        Label1.Text = MyRand.Next(0, 31).ToString
+        Label3.Text = MyRand.Next(0, 31).ToString
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+
+    End Sub
+
+    ''' <summary>
+    ''' Reset leaves the current question and the Next button as they are. Start draws a new
+    ''' question and enables Next.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "90"
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+        StartButton.Enabled = True
+        Timer1.Stop()
+    End Sub
+End Class

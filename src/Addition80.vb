@@ -1,0 +1,152 @@
+Public Class Addition80
+
+    Private MyRand As New Random
+    Private Random As Integer
+
+    Private Sub Addition80_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.WindowState = FormWindowState.Maximized
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+        Addition3.Hide()
+        Addition4.Hide()
+        Addition5.Hide()
+        Addition6.Hide()
+        Addition7.Hide()
+        Addition8.Hide()
+        Addition9.Hide()
+        Addition10.Hide()
+        Addition11.Hide()
+        Addition12.Hide()
+        Addition13.Hide()
+        Addition14.Hide()
+        Addition15.Hide()
+        Addition16.Hide()
+        Addition17.Hide()
+        Addition18.Hide()
+        Addition19.Hide()
+        Addition20.Hide()
+        Addition21.Hide()
+        Addition22.Hide()
+        Addition23.Hide()
+        Addition24.Hide()
+        Addition25.Hide()
+        Addition26.Hide()
+        Addition27.Hide()
+        Addition28.Hide()
+        Addition29.Hide()
+        Addition30.Hide()
+        Addition31.Hide()
+        Addition32.Hide()
+        Addition33.Hide()
+        Addition40.Hide()
+        Addition50.Hide()
+        Addition60.Hide()
+        Addition70.Hide()
+        Addition90.Hide()
+        Addition100.Hide()
+        Addition110.Hide()
+        Addition120.Hide()
+        Addition1000.Hide()
+        Addition2000.Hide()
+        Addition3000.Hide()
+        Addition4000.Hide()
+
+    End Sub
+
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+        StartButton.Enabled = False
+        ' The answer must match the expected text exactly, so a blank box, spaces or a leading
+        ' zero ("082") count as a mistake.
+        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+            ' VB converts the label text to a number, adds one and stores it back as text.
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
+            Dim p As New System.Media.SoundPlayer
+
+            p.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+
+            p.Load()
+            ' Play returns at once and the sound plays in the background, so the form keeps taking
+            ' answers.
+            p.Play()
+        End If
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+        End If
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+        End If
+        ' After the fifth mistake the form hides but the method keeps running, so a new question
+        ' is still drawn.
+        If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
+        End If
+        If IAmScore.Text = "20" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+            StartButton.Enabled = False
+            MsgBox("Level complete please go to next level")
+            Addition90.Show()
+            Me.Hide()
+
+        End If
+
+        CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
+        ' Next(0, 80) returns 0 to 79, so sums run from 0 to 158; for example 37 + 45 stores "82".
+        Label1.Text = MyRand.Next(0, 80).ToString
+        Label3.Text = MyRand.Next(0, 80).ToString
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+        UserAnswerTextBox.Text = ""
+    End Sub
+
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+
+        TimerTextBox1.Enabled = False
+        Timer1.Start()
+        ButtonNext.Enabled = True
+        ' Disabling Start keeps a second click from restarting the countdown mid-game.
+        StartButton.Enabled = False
+        Label1.Text = MyRand.Next(0, 80).ToString
+        Label3.Text = MyRand.Next(0, 80).ToString
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' The timer ticks every 1000 ms, so the starting "90" gives 90 seconds; Reset puts it back
+        ' to "90".
+        TimerTextBox1.Text = TimerTextBox1.Text - 1
+
+        If TimerTextBox1.Text = "0" Then
+            Timer1.Stop()
+            ButtonNext.Enabled = False
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        IAmScore.Text = "0"
+        IncorrectAnswers.Text = "0"
+        TimerTextBox1.Text = "90"
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
+        StartButton.Enabled = True
+        Timer1.Stop()
+
+    End Sub
+End Class
