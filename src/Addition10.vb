@@ -274,7 +274,7 @@ Public Class Addition10
 
         Addition4000.Hide()
 
-        AddingGame.Close()
+        HangManAdding_Game.Close()
 
         MultipleChoiceAddition40.Hide()
 

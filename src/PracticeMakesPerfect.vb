@@ -1,0 +1,5 @@
+''' <summary>
+''' Shown by a quiz screen on the fifth wrong answer.
+''' </summary>
+Public Class PracticeMakesPerfect
+End Class
