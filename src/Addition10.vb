@@ -90,7 +90,7 @@ Public Class Addition10
 
             Dim Sound As New System.Media.SoundPlayer
 
-            Sound.SoundLocation = "C:\Users\Sample\Desktop\Randomize24.wav"
+            Sound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
 
             Sound.Load()
             Sound.Play()

@@ -67,7 +67,7 @@ Public Class Addition100
             IAmScore.Text = IAmScore.Text + 1
         Else : IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim myPlayer As New System.Media.SoundPlayer()
-            myPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            myPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             myPlayer.Load()
             myPlayer.Play()
         End If

@@ -64,7 +64,7 @@ Public Class Addition1000
         Else
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)
             Dim Sound As New System.Media.SoundPlayer
-            Sound.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            Sound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             Sound.Load()
             Sound.Play()
         End If

@@ -81,7 +81,7 @@ Public Class Addition11
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim player As New SoundPlayer
-            player.SoundLocation = "C:\Users\Student\Desktop\Randomize24.wav"
+            player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             If IO.File.Exists(player.SoundLocation) Then
                 player.Load()
                 player.Play()

@@ -75,7 +75,7 @@ Public Class Addition110
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim Player As New System.Media.SoundPlayer
-            Player.SoundLocation = "C:\Users\Student\Desktop\Randomize24.wav"
+            Player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             Player.Load()
             Player.Play()
         End If

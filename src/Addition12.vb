@@ -82,7 +82,7 @@ Public Class Addition12
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim sp As New System.Media.SoundPlayer
-            sp.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' Load reads the file before playing, so a missing file fails here.
             sp.Load()
             sp.Play()

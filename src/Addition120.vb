@@ -84,7 +84,7 @@ Public Class Addition120
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' tone generator
             Dim Player As New SoundPlayer
-            Player.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            Player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             Player.Load()
             Player.Play()
 

@@ -107,7 +107,7 @@ Public Class Addition13
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)
 
             Dim myPlayer As New System.Media.SoundPlayer
-            myPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            myPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' Load reads the file before Play, which returns at once and plays in the background.
             myPlayer.Load()
             myPlayer.Play()

@@ -78,7 +78,7 @@ Public Class Addition14
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim WrongAnswerSoundPlayer As New System.Media.SoundPlayer
-            WrongAnswerSoundPlayer.SoundLocation = "C:\Users\SampleUser\Desktop\Randomize24.wav"
+            WrongAnswerSoundPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             WrongAnswerSoundPlayer.Load()
             WrongAnswerSoundPlayer.Play()
         End If

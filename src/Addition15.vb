@@ -88,7 +88,7 @@ Public Class Addition15
         Else
             IncorrectAnswers.Text = (IncorrectAnswers.Text + 1)
             MyAud = New Media.SoundPlayer
-            MyAud.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            MyAud.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             MyAud.Load()
             MyAud.Play()
         End If

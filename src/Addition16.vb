@@ -75,7 +75,7 @@ Public Class Addition16
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim soundPlayer = New Media.SoundPlayer
-            soundPlayer.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            soundPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             soundPlayer.Load()
             soundPlayer.Play()
         End If

@@ -95,7 +95,7 @@ Public Class Addition17
             ' becomes 4.
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim Player As New System.Media.SoundPlayer
-            Player.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            Player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' Load reads the file before Play, which then plays without blocking the answer
             ' checks.
             Player.Load()

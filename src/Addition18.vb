@@ -106,7 +106,7 @@ Public Class Addition18
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             Dim sound As New System.Media.SoundPlayer
-            sound.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sound.Load()
             sound.Play()
 

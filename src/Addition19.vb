@@ -90,7 +90,7 @@ Public Class Addition19
 
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim MyPlayer As New SoundPlayer
-            MyPlayer.SoundLocation = ("C:\Users\Dorvaren\Desktop\Randomize24.wav")
+            MyPlayer.SoundLocation = (IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav"))
             MyPlayer.Load()
             MyPlayer.Play()
         End If

@@ -81,7 +81,7 @@ Public Class Addition20
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim MyWavPlayer As SoundPlayer = New SoundPlayer()
-            MyWavPlayer.SoundLocation = "C:\Users\Teacher\Desktop\Randomize24.wav"
+            MyWavPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             MyWavPlayer.Load()
             MyWavPlayer.Play()
         End If

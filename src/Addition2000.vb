@@ -73,7 +73,7 @@ Public Class Addition2000
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             Dim MyPlayer As New System.Media.SoundPlayer
-            MyPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            MyPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             MyPlayer.Load()
             MyPlayer.Play()
         End If

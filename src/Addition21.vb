@@ -80,7 +80,7 @@ Public Class Addition21
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim sndplayer As System.Media.SoundPlayer
             sndplayer = New System.Media.SoundPlayer
-            sndplayer.SoundLocation = ("C:\Users\Student\Desktop\Randomize24.wav")
+            sndplayer.SoundLocation = (IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav"))
             sndplayer.Load()
             sndplayer.Play()
 

@@ -78,7 +78,7 @@ Public Class Addition22
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             'sound effect
             Dim effect As New System.Media.SoundPlayer
-            effect.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            effect.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             effect.Load()
             effect.Play()
         End If

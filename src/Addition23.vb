@@ -85,7 +85,7 @@ Public Class Addition23
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim s As New SoundPlayer
-            s.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            s.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             s.Load()
             s.Play()
 

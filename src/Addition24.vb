@@ -69,7 +69,7 @@ Public Class Addition24
 
 
             Dim randomize24 As New System.Media.SoundPlayer
-            randomize24.SoundLocation = ("C:\Users\Dorvaren\Desktop\Randomize24.wav")
+            randomize24.SoundLocation = (IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav"))
             randomize24.Load()
             randomize24.Play()
 

@@ -66,7 +66,7 @@ Public Class Addition25
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim sndplayer = New SoundPlayer
-            sndplayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sndplayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sndplayer.Load()
             sndplayer.Play()
         End If

@@ -87,7 +87,7 @@ Public Class Addition26
 
             Dim mySoundValue As New SoundPlayer()
 
-            mySoundValue.SoundLocation = "C:\Users\Sam\Desktop\Randomize24.wav"
+            mySoundValue.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
 
             ' If the sound file is missing, the mistake is still counted but nothing plays.
             If IO.File.Exists(mySoundValue.SoundLocation) Then

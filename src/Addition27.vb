@@ -73,7 +73,7 @@ Public Class Addition27
             Dim sndPlayer As New System.Media.SoundPlayer
             ' Load reads the file before Play starts it asynchronously; a missing file throws
             ' here.
-            sndPlayer.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            sndPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sndPlayer.Load()
             sndPlayer.Play()
         End If

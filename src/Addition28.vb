@@ -137,7 +137,7 @@ Public Class Addition28
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim My_Sound As New System.Media.SoundPlayer
-            My_Sound.SoundLocation = "C:\Users\Pupil\Desktop\Randomize24.wav"
+            My_Sound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' Load blocks until the file is read; Play then runs without waiting.
             My_Sound.Load()
             My_Sound.Play()

@@ -65,7 +65,7 @@ Public Class Addition29
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             Dim player As New System.Media.SoundPlayer
-            player.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             player.Load()
             player.Play()
 

@@ -72,7 +72,7 @@ Public Class Addition3
 
             'sound for a wrong answer
             Dim game_sound As New System.Media.SoundPlayer()
-            game_sound.SoundLocation = "C:\Users\Student\Desktop\Randomize24.wav"
+            game_sound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' If the sound file is missing, no sound plays and there is no error.
             If System.IO.File.Exists(game_sound.SoundLocation) Then
                 game_sound.Load()

@@ -67,7 +67,7 @@ Public Class Addition30
         Else
             IncorrectAnswers.Text += 1
             Dim Player As System.Media.SoundPlayer = New System.Media.SoundPlayer()
-            Player.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            Player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
 
             Player.Load()
             Player.Play()

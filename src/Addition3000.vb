@@ -76,7 +76,7 @@ Public Class Addition3000
 
             Dim wrong As System.Media.SoundPlayer
             wrong = New System.Media.SoundPlayer()
-            wrong.SoundLocation = "C:\Users\Student\Desktop\Randomize24.wav"
+            wrong.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             wrong.Load()
             wrong.Play()
 

@@ -68,7 +68,7 @@ Public Class Addition31
             IncorrectAnswers.Text += 1
             'sound play button
             Dim player As New Media.SoundPlayer
-            player.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             player.Load()
             player.Play()
 

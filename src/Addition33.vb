@@ -77,7 +77,7 @@ Public Class Addition33
         Else
             IncorrectAnswers.Text += 1
             Dim Sound As New System.Media.SoundPlayer
-            Sound.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            Sound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             Sound.Load()
             Sound.Play()
         End If

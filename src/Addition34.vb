@@ -69,7 +69,7 @@ Public Class Addition34
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             Dim myplayer As New System.Media.SoundPlayer
-            myplayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            myplayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             myplayer.Load()
             myplayer.Play()
         End If

@@ -69,7 +69,7 @@ Public Class Addition4
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim MySound As New System.Media.SoundPlayer
-            MySound.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            MySound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             MySound.Load()
             MySound.Play()
 

@@ -65,7 +65,7 @@ Public Class Addition40
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim AudioPlayer As New System.Media.SoundPlayer
-            AudioPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            AudioPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' Load reads the file first, and Play then plays it without blocking.
             AudioPlayer.Load()
             AudioPlayer.Play()

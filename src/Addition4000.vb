@@ -69,7 +69,7 @@ Public Class Addition4000
         Else
             IncorrectAnswers.Text += 1
             Dim WrongAnswer As New System.Media.SoundPlayer
-            WrongAnswer.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            WrongAnswer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             WrongAnswer.Load()
             WrongAnswer.Play()
 

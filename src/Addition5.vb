@@ -75,7 +75,7 @@ Public Class Addition5
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             'sound for incorrect answer
             Dim sp As New System.Media.SoundPlayer
-            sp.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sp.Load()
             sp.Play()
 

@@ -82,7 +82,7 @@ Public Class Addition50
         Else
             IncorrectAnswers.Text += 1
             Dim Randomize24 As New System.Media.SoundPlayer
-            Randomize24.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            Randomize24.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
 
             ' A missing sound file is skipped rather than raising an error.
             If System.IO.File.Exists(Randomize24.SoundLocation) Then

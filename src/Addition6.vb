@@ -73,7 +73,7 @@ Public Class Addition6
 
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim sndPlayer As New System.Media.SoundPlayer()
-            sndPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sndPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' A missing sound file skips the sound instead of failing the click.
             If System.IO.File.Exists(sndPlayer.SoundLocation) Then
                 sndPlayer.Load()

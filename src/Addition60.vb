@@ -72,7 +72,7 @@ Public Class Addition60
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)
 
             Dim SoundPlayer As New System.Media.SoundPlayer
-            SoundPlayer.SoundLocation = "C:\Users\Student\Desktop\Randomize24.wav"
+            SoundPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             ' Load reads the file before Play starts it, and a missing file throws here.
             SoundPlayer.Load()
             SoundPlayer.Play()

@@ -83,7 +83,7 @@ Public Class Addition7
 
             Dim sound8 As New System.Media.SoundPlayer
 
-            sound8.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sound8.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sound8.Load()
 
             sound8.Play()

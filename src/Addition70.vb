@@ -66,7 +66,7 @@ Public Class Addition70
          IAmScore.Text = CDbl(IAmScore.Text) + 1
       Else
          IncorrectAnswers.Text = CDbl(IncorrectAnswers.Text) + 1
-         Dim filename As String = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+         Dim filename As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
          Dim player As New SoundPlayer
          player.SoundLocation = filename
          player.Load()

@@ -74,7 +74,7 @@ Public Class Addition8
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1      'Adds 1 for incorrect answers
             Dim MyWavPlayer As New SoundPlayer            ' plays soundplayer only when answer is incorrect
-            MyWavPlayer.SoundLocation = "C:\Users\Teacher\Desktop\Randomize24.wav"
+            MyWavPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             MyWavPlayer.Load()
             MyWavPlayer.Play()
         End If

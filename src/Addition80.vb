@@ -68,7 +68,7 @@ Public Class Addition80
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim p As New System.Media.SoundPlayer
 
-            p.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            p.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
 
             p.Load()
             ' Play returns at once and the sound plays in the background, so the form keeps taking

@@ -72,7 +72,7 @@ Public Class Addition9
         Else
             IncorrectAnswers.Text = (IncorrectAnswers.Text + 1)
             Dim player As New System.Media.SoundPlayer
-            player.SoundLocation = "C:\Users\Sam\Desktop\Randomize24.wav"
+            player.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             player.Load()
             player.Play()
         End If

@@ -75,7 +75,7 @@ Public Class Addition90
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)
             Dim sndPlayer As System.Media.SoundPlayer
             sndPlayer = New SoundPlayer()
-            sndPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sndPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sndPlayer.Load()
             sndPlayer.Play()
 

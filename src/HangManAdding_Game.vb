@@ -18,7 +18,7 @@ Public Class HangManAdding_Game
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             Dim PlayMySound As New SoundPlayer
-            PlayMySound.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            PlayMySound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             PlayMySound.Load()
             PlayMySound.Play()
 

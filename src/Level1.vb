@@ -19,7 +19,7 @@ Public Class Level1
             Dim myObject As New SoundPlayer
 
             'Open your sound file
-            myObject.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            myObject.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
 
             ' This is a bonus. .Load Will force the file to be loaded
             myObject.Load()

@@ -27,7 +27,7 @@ Public Class Level10
 
             'Add sound for incorrect answer
             Dim SP = New System.Media.SoundPlayer
-            SP.SoundLocation = "C:\Users\Student\Desktop\Randomize24.wav"
+            SP.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             SP.Load()
             SP.Play()
 

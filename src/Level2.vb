@@ -62,7 +62,7 @@ Public Class Level2
 
             ' sounds required here
             Dim soundplayer As New System.Media.SoundPlayer
-            soundplayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            soundplayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             soundplayer.Load()
             soundplayer.Play()
 

@@ -20,7 +20,7 @@ Public Class Level3
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim tempPlayer As New System.Media.SoundPlayer
 
-            tempPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            tempPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             tempPlayer.Load()
             tempPlayer.Play()
         End If

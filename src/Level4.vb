@@ -34,28 +34,28 @@ Public Class Level4
 
         If IncorrectAnswers.Text = "1" Then
             PictureBox1.Show()
-            sp.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sp.Load()
             sp.Play()
         End If
 
         If IncorrectAnswers.Text = "2" Then
             PictureBox2.Show()
-            sp.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sp.Load()
             sp.Play()
         End If
 
         If IncorrectAnswers.Text = "3" Then
             PictureBox3.Show()
-            sp.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sp.Load()
             sp.Play()
         End If
 
         If IncorrectAnswers.Text = "4" Then
             PictureBox4.Show()
-            sp.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sp.Load()
             sp.Play()
         End If
@@ -64,7 +64,7 @@ Public Class Level4
         ' to set the next question.
         If IncorrectAnswers.Text = "5" Then
             PictureBox5.Show()
-            sp.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sp.Load()
             sp.Play()
             Timer1.Stop()

@@ -25,7 +25,7 @@ Public Class Level5
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' this bit is playing a sound
             Dim myFirstSoundPlayer As New System.Media.SoundPlayer()
-            myFirstSoundPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\Randomize24.wav"
+            myFirstSoundPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             myFirstSoundPlayer.Load()
             myFirstSoundPlayer.Play()
 

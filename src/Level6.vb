@@ -20,7 +20,7 @@ Public Class Level6
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim Play1 As New System.Media.SoundPlayer
-            Play1.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            Play1.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             Play1.Load()
             Play1.Play()
         End If

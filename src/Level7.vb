@@ -25,7 +25,7 @@ Public Class Level7
 
             'sound error
             Dim mysound As New System.Media.SoundPlayer
-            mysound.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav" 'this plays
+            mysound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav") 'this plays
             mysound.Load()
             mysound.Play()
 

@@ -24,7 +24,7 @@ Public Class Level8
         Else
             Me.IncorrectAnswers.Text = Me.IncorrectAnswers.Text + 1
             Dim sp As System.Media.SoundPlayer = New System.Media.SoundPlayer
-            sp.SoundLocation = "C:\Users\Player\Desktop\Randomize24.wav"
+            sp.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             sp.Load()
             sp.Play()
 

@@ -31,7 +31,7 @@ Public Class Level9
             Dim mysound45 As New Media.SoundPlayer()
             ' Load throws if this file is missing; the wrong answer is already counted, but the
             ' rest of this handler is skipped.
-            mysound45.SoundLocation = "C:\Users\Student\Desktop\Randomize24.wav"
+            mysound45.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav")
             mysound45.Load()
             mysound45.Play()
 

@@ -26,7 +26,7 @@ Public Class Master1
             IncorrectAnswers.Text += 1
 
             Dim music As New System.Media.SoundPlayer
-            music.SoundLocation() = ("C:\Users\Dorvaren\Desktop\Randomize24.wav")
+            music.SoundLocation() = (IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Randomize24.wav"))
             music.Load()
             music.Play()
 

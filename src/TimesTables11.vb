@@ -16,7 +16,7 @@ Public Class TimesTables11
 
             Dim letsplayawavefile As New System.Media.SoundPlayer
 
-            letsplayawavefile.SoundLocation = "C:\Users\Player\Desktop\TimesTablesSound1.wav"
+            letsplayawavefile.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             letsplayawavefile.Load()
             letsplayawavefile.Play()
 

@@ -48,7 +48,7 @@ Public Class TimesTables14
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim sndPlayer As System.Media.SoundPlayer
             sndPlayer = New System.Media.SoundPlayer
-            sndPlayer.SoundLocation = "C:\Users\Pupil\Desktop\TimesTablesSound1.wav"
+            sndPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             sndPlayer.Load()
             sndPlayer.Play()
 

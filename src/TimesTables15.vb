@@ -20,7 +20,7 @@ Public Class TimesTables15
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim sp As New System.Media.SoundPlayer
 
-            Dim location As String = "C:\Users\Player\Desktop\TimesTablesSound1.wav"
+            Dim location As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             sp.SoundLocation = location
             sp.Load()
             sp.Play()

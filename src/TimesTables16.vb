@@ -57,7 +57,7 @@ Public Class TimesTables16
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             IncorrectAnswerTimesTables = New System.Media.SoundPlayer
-            IncorrectAnswerTimesTables.SoundLocation = "C:\Users\Student\Desktop\TimesTablesSound1.wav"
+            IncorrectAnswerTimesTables.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             IncorrectAnswerTimesTables.Load()
             IncorrectAnswerTimesTables.Play()
 

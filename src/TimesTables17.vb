@@ -34,7 +34,7 @@ Public Class TimesTables17
         Else
             IncorrectAnswers.Text += 1
             Dim Play As New System.Media.SoundPlayer
-            Play.SoundLocation = "C:\Users\Dorvaren\Desktop\TimesTablesSound1.wav"
+            Play.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             Play.Load()
             Play.Play()
         End If

@@ -55,7 +55,7 @@ Public Class TimesTables3
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
 
             Dim CorrectAnswerBeep As System.Media.SoundPlayer = New System.Media.SoundPlayer()
-            CorrectAnswerBeep.SoundLocation = "C:\Users\Dorvaren\Desktop\TimesTablesSound1.wav"
+            CorrectAnswerBeep.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             CorrectAnswerBeep.Load()
             CorrectAnswerBeep.Play()
 

@@ -37,7 +37,7 @@ Public Class TimesTables5
         Else
             IncorrectAnswers.Text += 1
             Dim wrongsound As New System.Media.SoundPlayer()
-            wrongsound.SoundLocation = ("C:\Users\Sam\Desktop\TimesTablesSound1.wav")
+            wrongsound.SoundLocation = (IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav"))
             wrongsound.Load()
             wrongsound.Play()
 

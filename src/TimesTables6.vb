@@ -44,7 +44,7 @@ Public Class TimesTables6
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim sound As New System.Media.SoundPlayer
-            sound.SoundLocation = "C:\Users\Player\Desktop\TimesTablesSound1.wav"
+            sound.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             sound.Load()
             sound.Play()
         End If

@@ -23,7 +23,7 @@ Public Class TimesTables7
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim PlaySoundforme As New System.Media.SoundPlayer
-            PlaySoundforme.SoundLocation = "C:\Users\Dorvaren\Desktop\TimesTablesSound1.wav"
+            PlaySoundforme.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             PlaySoundforme.Load()
             PlaySoundforme.Play()
 

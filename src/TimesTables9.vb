@@ -58,7 +58,7 @@ Public Class TimesTables9
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             Dim MyPlayer As New Media.SoundPlayer
-            MyPlayer.SoundLocation = "C:\Users\Dorvaren\Desktop\TimesTablesSound1.wav"
+            MyPlayer.SoundLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TimesTablesSound1.wav")
             MyPlayer.Load()
             MyPlayer.Play()
         End If

@@ -25,6 +25,43 @@ Public MustInherit Class Screens
         Return Find(form, name).Text
     End Function
 
+    ' Types the hidden correct answer and clicks Next.
+    Protected Shared Sub AnswerRight(form As Form)
+        Find(form, "UserAnswerTextBox").Text = Read(form, "CorrectAnswerTextBox")
+        Click(form, "ButtonNext")
+    End Sub
+
+    Protected Shared Sub AnswerWrong(form As Form)
+        Find(form, "UserAnswerTextBox").Text = "wrong"
+        Click(form, "ButtonNext")
+    End Sub
+
+    ' A MsgBox waits for its OK: this closes it from a timer that ticks inside its loop.
+    Protected Shared Sub CloseTheNextMessage()
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    Dim message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                    If message IsNot Nothing Then
+                                        closer.Stop()
+                                        message.Close()
+                                    End If
+                                End Sub
+        closer.Start()
+    End Sub
+
+    ' What the screens speak through the voice stand-in, which writes to standard output.
+    Protected Shared Function Spoken(action As Action) As String
+        Dim heard As New IO.StringWriter()
+        Dim before = Console.Out
+        Console.SetOut(heard)
+        Try
+            action()
+        Finally
+            Console.SetOut(before)
+        End Try
+        Return heard.ToString()
+    End Function
+
     ' Closes every screen, so the next test gets new default instances.
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()

@@ -16,8 +16,7 @@ Public Class StartTests
     Public Sub Addition3ScoresARightAnswer()
         Dim form = Open("Addition3")
         Click(form, "StartButton")
-        Find(form, "UserAnswerTextBox").Text = Read(form, "CorrectAnswerTextBox")
-        Click(form, "ButtonNext")
+        AnswerRight(form)
         Assert.Equal("1", Read(form, "IAmScore"))
         Assert.Equal("0", Read(form, "IncorrectAnswers"))
     End Sub
