@@ -236,11 +236,10 @@ Partial Public Class AdditionTable
     Friend WithEvents Label2 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' The signature matches the EventHandler delegate, so this method can be attached to the
-    ''' form's Load event. It has no Handles clause, so it runs only where it is attached with
-    ''' AddHandler or called directly.
+    ''' The signature matches the EventHandler delegate, and Handles MyBase.Load runs this method
+    ''' when the form loads, before it is first shown.
     ''' </summary>
-    Private Sub AdditionTable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AdditionTable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Maximized sizes the form to the working area of its current screen, leaving the taskbar
         ' visible. The normal bounds are kept, so restoring returns the form to its previous size
         ' and position.

@@ -7,6 +7,330 @@ Partial Public Class RomanNumerals
     ''' </summary>
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'this subroutine is used to display I in the text box when the user clicks on the button
+        TextBox1.Text = "I"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "1"
+        voice.Speak(Stest)      'say I when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        'this subroutine is used to display II in the text box when the user clicks on the button
+        TextBox1.Text = "II"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "2"
+        voice.Speak(Stest)      'say II when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        'this subroutine is used to display III in the text box when the user clicks on the button
+        TextBox1.Text = "III"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "3"
+        voice.Speak(Stest)      'say III when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        'this subroutine is used to display IV in the text box when the user clicks on the button
+        TextBox1.Text = "IV"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "4"
+        voice.Speak(Stest)      'say IV when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        'this subroutine is used to display V in the text box when the user clicks on the button
+        TextBox1.Text = "V"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "5"
+        voice.Speak(Stest)      'say V when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        'this subroutine is used to display VI in the text box when the user clicks on the button
+        TextBox1.Text = "VI"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "6"
+        voice.Speak(Stest)      'say VI when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        'this subroutine is used to display VII in the text box when the user clicks on the button
+        TextBox1.Text = "VII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "7"
+        voice.Speak(Stest)      'say VII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        'this subroutine is used to display VIII in the text box when the user clicks on the button
+        TextBox1.Text = "VIII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "8"
+        voice.Speak(Stest)      'say VIII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        'this subroutine is used to display IX in the text box when the user clicks on the button
+        TextBox1.Text = "IX"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "9"
+        voice.Speak(Stest)      'say IX when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        'this subroutine is used to display X in the text box when the user clicks on the button
+        TextBox1.Text = "X"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "10"
+        voice.Speak(Stest)      'say X when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        'this subroutine is used to display XI in the text box when the user clicks on the button
+        TextBox1.Text = "XI"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "11"
+        voice.Speak(Stest)      'say XI when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        'this subroutine is used to display XII in the text box when the user clicks on the button
+        TextBox1.Text = "XII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "12"
+        voice.Speak(Stest)      'say XII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        'this subroutine is used to display XIII in the text box when the user clicks on the button
+        TextBox1.Text = "XIII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "13"
+        voice.Speak(Stest)      'say XIII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        'this subroutine is used to display XIV in the text box when the user clicks on the button
+        TextBox1.Text = "XIV"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "14"
+        voice.Speak(Stest)      'say XIV when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        'this subroutine is used to display XV in the text box when the user clicks on the button
+        TextBox1.Text = "XV"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "15"
+        voice.Speak(Stest)      'say XV when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        'this subroutine is used to display XVI in the text box when the user clicks on the button
+        TextBox1.Text = "XVI"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "16"
+        voice.Speak(Stest)      'say XVI when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        'this subroutine is used to display XVII in the text box when the user clicks on the button
+        TextBox1.Text = "XVII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "17"
+        voice.Speak(Stest)      'say XVII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        'this subroutine is used to display XVIII in the text box when the user clicks on the button
+        TextBox1.Text = "XVIII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "18"
+        voice.Speak(Stest)      'say XVIII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        'this subroutine is used to display XIX in the text box when the user clicks on the button
+        TextBox1.Text = "XIX"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "19"
+        voice.Speak(Stest)      'say XIX when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        'this subroutine is used to display XX in the text box when the user clicks on the button
+        TextBox1.Text = "XX"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "20"
+        voice.Speak(Stest)      'say XX when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        'this subroutine is used to display XXI in the text box when the user clicks on the button
+        TextBox1.Text = "XXI"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "21"
+        voice.Speak(Stest)      'say XXI when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        'this subroutine is used to display XXII in the text box when the user clicks on the button
+        TextBox1.Text = "XXII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "22"
+        voice.Speak(Stest)      'say XXII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        'this subroutine is used to display XXIII in the text box when the user clicks on the button
+        TextBox1.Text = "XXIII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "23"
+        voice.Speak(Stest)      'say XXIII when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        'this subroutine is used to display XXIV in the text box when the user clicks on the button
+        TextBox1.Text = "XXIV"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "24"
+        voice.Speak(Stest)      'say XXIV when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        'this subroutine is used to display XXV in the text box when the user clicks on the button
+        TextBox1.Text = "XXV"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "25"
+        voice.Speak(Stest)      'say XXV when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        'this subroutine is used to display XXVI in the text box when the user clicks on the button
+        TextBox1.Text = "XXVI"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "26"
+        voice.Speak(Stest)      'say XXVI when the user clicks on the button 
+
+    End Sub
+
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        'this subroutine is used to display XXVII in the text box when the user clicks on the button
+        TextBox1.Text = "XXVII"
+        Dim voice As Object
+        Dim Stest As String
+        voice = CreateObject("Sapi.Spvoice")           'refer to SAPI voice
+
+        Stest = "27"
+        voice.Speak(Stest)      'say XXVII when the user clicks on the button 
+
+    End Sub
+
     ''' <summary>
     ''' each handler makes its own new voice object, so no rate or volume setting carries over from
     ''' one click to the next. Handles Button28.Click needs Button28 declared WithEvents in this

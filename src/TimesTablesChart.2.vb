@@ -5,7 +5,7 @@ Partial Public Class TimesTablesChart
     ''' This button speaks only the bare number "8", not a multiplication fact. The button numbers
     ''' do not follow the grid order, so the string is the only thing that decides what is heard.
     ''' </summary>
-    Private Sub Button167_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button167_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button167.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -20,7 +20,7 @@ Partial Public Class TimesTablesChart
         kVoice.Speak(kWords)
     End Sub
 
-    Private Sub Button166_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button166_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button166.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -29,7 +29,7 @@ Partial Public Class TimesTablesChart
         kVoice.Speak(kWords)
     End Sub
 
-    Private Sub Button165_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button165_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button165.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -38,7 +38,7 @@ Partial Public Class TimesTablesChart
         kVoice.Speak(kWords)
     End Sub
 
-    Private Sub Button164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button164.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -47,7 +47,7 @@ Partial Public Class TimesTablesChart
         kVoice.Speak(kWords)
     End Sub
 
-    Private Sub Button163_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button163_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button163.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -55,7 +55,7 @@ Partial Public Class TimesTablesChart
         kWords = "12"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button135.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -65,7 +65,7 @@ Partial Public Class TimesTablesChart
         kWords = "3 times 1 = 3"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button136.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -73,7 +73,7 @@ Partial Public Class TimesTablesChart
         kWords = "4 times 1 = 4"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button137.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -81,7 +81,7 @@ Partial Public Class TimesTablesChart
         kWords = "5 times 1 = 5"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button138.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -89,7 +89,7 @@ Partial Public Class TimesTablesChart
         kWords = "6 times 1 = 6"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button139.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -97,7 +97,7 @@ Partial Public Class TimesTablesChart
         kWords = "7 times 1 = 7"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button140.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -105,7 +105,7 @@ Partial Public Class TimesTablesChart
         kWords = "8 times 1 = 8"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button141.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -113,7 +113,7 @@ Partial Public Class TimesTablesChart
         kWords = "9 times 1 = 9"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button142.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -121,7 +121,7 @@ Partial Public Class TimesTablesChart
         kWords = "10 times 1 = 10"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button143.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -129,7 +129,7 @@ Partial Public Class TimesTablesChart
         kWords = "11 times 1 = 11"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button144.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -138,7 +138,7 @@ Partial Public Class TimesTablesChart
         kWords = "12 times 1 = 12"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button130.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -147,7 +147,7 @@ Partial Public Class TimesTablesChart
         kWords = "3 times 2 = 6"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -155,7 +155,7 @@ Partial Public Class TimesTablesChart
         kWords = "3 times 3 = 9"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button102.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -163,7 +163,7 @@ Partial Public Class TimesTablesChart
         kWords = "3 times 4 = 12"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button71.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -234,7 +234,7 @@ Partial Public Class TimesTablesChart
         kWords = "3 times 12 = 36"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button129.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -242,7 +242,7 @@ Partial Public Class TimesTablesChart
         kWords = "4 times 2 = 8"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button109.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -250,7 +250,7 @@ Partial Public Class TimesTablesChart
         kWords = "4 times 3 = 12"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click
         Dim kVoice As Object
         Dim kWords As String
 
@@ -258,7 +258,7 @@ Partial Public Class TimesTablesChart
         kWords = "4 times 4 = 16"
         kVoice.Speak(kWords)
     End Sub
-    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
         Dim kVoice As Object
         Dim kWords As String
 

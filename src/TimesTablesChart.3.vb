@@ -6,7 +6,7 @@ Partial Public Class TimesTablesChart
     ''' only place that ties a button to its fact, because button numbers do not follow chart order:
     ''' Button128 reads 5 times 2 and Button26 reads 5 times 12.
     ''' </summary>
-    Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button128.Click
         'This code makes the computer say what it says
         Dim phrase As String
         ' The voice is typed As Object, so Speak is looked up only at run time; this needs Option
@@ -22,11 +22,10 @@ Partial Public Class TimesTablesChart
         voice.Speak(phrase)
     End Sub
     ''' <summary>
-    ''' This handler and the others without a Handles clause (Button128, 113, 100, 69, 127, 114, 99,
-    ''' 68, 115, 97, 67, 125, 116, 98) get clicks only through an AddHandler call, because Visual
-    ''' Basic connects only Handles methods to events by itself.
+    ''' Handles Button113.Click joins this handler to its cell, as every cell's handler is joined to
+    ''' its own button.
     ''' </summary>
-    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button113.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -35,7 +34,7 @@ Partial Public Class TimesTablesChart
         phrase = "5 times 3 = 15"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button100.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -44,7 +43,7 @@ Partial Public Class TimesTablesChart
         phrase = "5 times 4 = 20"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -122,7 +121,7 @@ Partial Public Class TimesTablesChart
         phrase = "5 times 12 = 60"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button127.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -133,7 +132,7 @@ Partial Public Class TimesTablesChart
         phrase = "6 times 2 = 12"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -142,7 +141,7 @@ Partial Public Class TimesTablesChart
         phrase = "6 times 3 = 18"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button99.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -151,7 +150,7 @@ Partial Public Class TimesTablesChart
         phrase = "6 times 4 = 24"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -236,7 +235,7 @@ Partial Public Class TimesTablesChart
         phrase = "7 times 2 = 14"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -245,7 +244,7 @@ Partial Public Class TimesTablesChart
         phrase = "7 times 3 = 21"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button97.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -254,7 +253,7 @@ Partial Public Class TimesTablesChart
         phrase = "7 times 4 = 28"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -331,7 +330,7 @@ Partial Public Class TimesTablesChart
     ''' Only 8 times 2, 3 and 4 are read in this part; each result is still 8 multiplied by the
     ''' second number, for example 8 times 3 gives 24.
     ''' </summary>
-    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button125.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -340,7 +339,7 @@ Partial Public Class TimesTablesChart
         phrase = "8 times 2 = 16"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object
@@ -349,7 +348,7 @@ Partial Public Class TimesTablesChart
         phrase = "8 times 3 = 24"
         voice.Speak(phrase)
     End Sub
-    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button98.Click
         'This code makes the computer say what it says
         Dim phrase As String
         Dim voice As Object

@@ -74,28 +74,28 @@ Partial Public Class TimesTablesChart
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button124_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button124_Click(sender As System.Object, e As System.EventArgs) Handles Button124.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "9 times 2 = 18"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button119_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button119_Click(sender As System.Object, e As System.EventArgs) Handles Button119.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "9 times 3 = 27"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button105_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button105_Click(sender As System.Object, e As System.EventArgs) Handles Button105.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "9 times 4 = 36"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button123_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button123_Click(sender As System.Object, e As System.EventArgs) Handles Button123.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "9 times 5 = 45"
@@ -151,119 +151,119 @@ Partial Public Class TimesTablesChart
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button122_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button122_Click(sender As System.Object, e As System.EventArgs) Handles Button122.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 2 = 20"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button118_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button118_Click(sender As System.Object, e As System.EventArgs) Handles Button118.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 3 = 30"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button106_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button106_Click(sender As System.Object, e As System.EventArgs) Handles Button106.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 4 = 40"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button73_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button73_Click(sender As System.Object, e As System.EventArgs) Handles Button73.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 5 = 50"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button81_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button81_Click(sender As System.Object, e As System.EventArgs) Handles Button81.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 6 = 60"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button82_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button82_Click(sender As System.Object, e As System.EventArgs) Handles Button82.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 7 = 70"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button83_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button83_Click(sender As System.Object, e As System.EventArgs) Handles Button83.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 8 = 80"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button84_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button84_Click(sender As System.Object, e As System.EventArgs) Handles Button84.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 9 = 90"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button85_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button85_Click(sender As System.Object, e As System.EventArgs) Handles Button85.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 10 = 100"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button86_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button86_Click(sender As System.Object, e As System.EventArgs) Handles Button86.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 11 = 110"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button87_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button87_Click(sender As System.Object, e As System.EventArgs) Handles Button87.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "10 times 12 = 120"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button121_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button121_Click(sender As System.Object, e As System.EventArgs) Handles Button121.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "11 times 2 = 22"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button117_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button117_Click(sender As System.Object, e As System.EventArgs) Handles Button117.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "11 times 3 = 33"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button108_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button108_Click(sender As System.Object, e As System.EventArgs) Handles Button108.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "11 times 4 = 44"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button93_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button93_Click(sender As System.Object, e As System.EventArgs) Handles Button93.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "11 times 5 = 55"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button74_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button74_Click(sender As System.Object, e As System.EventArgs) Handles Button74.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "11 times 6 = 66"
         objVoice.Speak(speak)
     End Sub
 
-    Private Sub Button75_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button75_Click(sender As System.Object, e As System.EventArgs) Handles Button75.Click
         Dim objVoice As Object, speak As String
         objVoice = CreateObject("Sapi.Spvoice")
         speak = "11 times 7 = 77"

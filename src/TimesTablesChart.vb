@@ -16,7 +16,7 @@ Partial Public Class TimesTablesChart
     ''' Load runs before the form is first shown, so the chart opens full screen instead of
     ''' appearing at its designed size first.
     ''' </summary>
-    Private Sub TimesTablesChart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimesTablesChart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
@@ -25,7 +25,7 @@ Partial Public Class TimesTablesChart
     ''' typed in, not computed, so after editing a sentence check its answer by hand, for example 2
     ''' times 7 = 14.
     ''' </summary>
-    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button133.Click
 
         ' A new voice is created on every click, so nothing carries over between clicks and each
         ' sentence uses the system's default voice and rate.
@@ -43,7 +43,7 @@ Partial Public Class TimesTablesChart
 
     End Sub
 
-    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button132.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -51,7 +51,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button112.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -59,7 +59,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -79,7 +79,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -87,7 +87,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -95,7 +95,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -103,7 +103,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -111,7 +111,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -119,7 +119,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -127,7 +127,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -139,7 +139,7 @@ Partial Public Class TimesTablesChart
     ''' The number handlers speak only the bare table number, so a heading says "2" while a cell
     ''' says the whole fact.
     ''' </summary>
-    Private Sub Button173_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button173_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button173.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -147,7 +147,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button134.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -155,7 +155,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button131.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -163,7 +163,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -171,7 +171,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -179,7 +179,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -187,7 +187,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -195,7 +195,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -243,7 +243,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button172_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button172_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button172.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -251,7 +251,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button171_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button171_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button171.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -259,7 +259,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button170_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button170_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button170.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -267,7 +267,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button169_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button169_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button169.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -275,7 +275,7 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
-    Private Sub Button168_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button168_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button168.Click
         Dim sp
         Dim a As String
         sp = CreateObject("Sapi.Spvoice")
@@ -283,4 +283,15 @@ Partial Public Class TimesTablesChart
         sp.Speak(a)
     End Sub
 
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
+        Addition3.Show()
+    End Sub
+
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
+        Multiplication.Show()
+    End Sub
+
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+        Level1.Show()
+    End Sub
 End Class

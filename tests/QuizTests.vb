@@ -34,9 +34,7 @@ Public Class QuizTests
     <Fact>
     Public Sub TimesTablePickerOpensLevelFourWhichScores()
         Dim picker = Open("Multiplication")
-        Dim label = picker.Controls.Cast(Of Control)().Single(Function(c) c.Text = "No more than 4")
-        label.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
-        Application.DoEvents()
+        Click(picker.Controls.Cast(Of Control)().Single(Function(c) c.Text = "No more than 4"))
         Dim form As Form = My.MyProject.Forms.TimesTable4
         Assert.True(form.Visible)
         Click(form, "StartButton")

@@ -17,7 +17,16 @@ Public MustInherit Class Screens
     End Function
 
     Protected Shared Sub Click(form As Form, name As String)
-        CType(Find(form, name), IButtonControl).PerformClick()
+        Click(Find(form, name))
+    End Sub
+
+    ' A button is clicked as the mouse does; a label, which has no PerformClick, raises its Click.
+    Protected Shared Sub Click(control As Control)
+        If TypeOf control Is IButtonControl Then
+            CType(control, IButtonControl).PerformClick()
+        Else
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        End If
         Application.DoEvents()
     End Sub
 
