@@ -139,7 +139,7 @@ Public Class Addition120
         ' Next(0, 120) returns 0 to 119, so 120 itself never appears.
         Label3.Text = MyRand.Next(0, 120)
         ' add the two results and place in the correct answer box.
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         'clear my answer text box.
         UserAnswerTextBox.Text = ""
 
@@ -160,7 +160,7 @@ Public Class Addition120
         Label3.Text = MyRand.Next(0, 120).ToString
 
         ' add the random numbers asigned to each label
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
 
     End Sub

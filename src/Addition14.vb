@@ -124,7 +124,7 @@ Public Class Addition14
         ' Random.Next excludes its upper bound, so each number drawn here is 0 to 13, never 14.
         Label1.Text = MyRand.Next(0, 14).ToString
         Label3.Text = MyRand.Next(0, 14).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
 
     End Sub
@@ -137,7 +137,7 @@ Public Class Addition14
         StartButton.Enabled = False
         Label1.Text = MyRand.Next(0, 14).ToString
         Label3.Text = MyRand.Next(0, 14).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
     End Sub
 

@@ -150,7 +150,7 @@ Public Class Addition17
         Label1.Text = MyRand.Next(0, 17).ToString
         Label3.Text = MyRand.Next(0, 17).ToString
 
-        CorrectAnswerTextBox.Text = (Label1.Text) + (Label3.Text)
+        CorrectAnswerTextBox.Text = (CDbl(Label1.Text)) + (CDbl(Label3.Text))
         'when next is clicked the previous answer that was stored will be deleted
         UserAnswerTextBox.Text = ""
 
@@ -177,7 +177,7 @@ Public Class Addition17
         Label3.Text = MyRand.Next(0, 17).ToString
 
         'Correct answer stored on the form
-        CorrectAnswerTextBox.Text = (Label1.Text) + (Label3.Text)
+        CorrectAnswerTextBox.Text = (CDbl(Label1.Text)) + (CDbl(Label3.Text))
 
     End Sub
 

@@ -140,7 +140,7 @@ Public Class Addition19
         Label1.Text = (MyRand.Next(0, 19).ToString)
         Label3.Text = (MyRand.Next(0, 19).ToString)
 
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
         UserAnswerTextBox.Text = ""
 
@@ -156,7 +156,7 @@ Public Class Addition19
         Label1.Text = (MyRand.Next(0, 19).ToString)
         Label3.Text = (MyRand.Next(0, 19).ToString)
 
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
     End Sub
 

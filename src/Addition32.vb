@@ -123,7 +123,7 @@ Public Class Addition32
         ' Next's upper bound is exclusive, so each number is 0 to 31.
         Label1.Text = MyRand.Next(0, 32).ToString
         Label3.Text = MyRand.Next(0, 32).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = "" 'Clears the answerbox each time the next button is pressed 
     End Sub
 
@@ -150,7 +150,7 @@ Public Class Addition32
         Label1.Text = MyRand.Next(0, 32).ToString
         Label3.Text = MyRand.Next(0, 32).ToString
         'add the two random numbers together to obtain the correct answer 
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'Resets back to start positions 

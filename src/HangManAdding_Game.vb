@@ -63,7 +63,7 @@ Public Class HangManAdding_Game
         Label3.Text = MyRand.Next(0, 20).ToString
 
 
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
         UserAnswerTextBox.Text = ""
     End Sub
@@ -83,7 +83,7 @@ Public Class HangManAdding_Game
         Label3.Text = MyRand.Next(0, 20).ToString
 
 
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick

@@ -46,6 +46,16 @@ Public Class HigherThan
         StartButton.Enabled = False
         HigherButton.Enabled = True
         LowerButton.Enabled = True
+        ' The choice is judged against the pair on screen, before the next pair is drawn: Higher
+        ' is right when the left digit is higher, Lower when the right one is.
+        If (CheckBox1.CheckState = 1 And CheckBox3.CheckState = 1) Or (CheckBox2.CheckState = 1 And CheckBox4.CheckState = 1) Then
+            ' The label text converts to a number before adding, so "3" + 1 gives 4.
+            IAmScore.Text = IAmScore.Text + 1
+        Else
+            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
+        End If
+        CheckBox3.CheckState = CheckState.Unchecked
+        CheckBox4.CheckState = CheckState.Unchecked
         ' Next(0, 9) gives 0 to 8, so each value stays a single digit.
         Label1.Text = MyRand.Next(0, 9).ToString()
         Label3.Text = MyRand.Next(0, 9).ToString()
@@ -59,20 +69,6 @@ Public Class HigherThan
             CheckBox2.CheckState = "1"
         Else
             CheckBox2.CheckState = "0"
-        End If
-
-        If CheckBox2.CheckState = 1 & CheckBox4.CheckState = 1 Then
-            ' The label text converts to a number before adding, so "3" + 1 gives 4.
-            IAmScore.Text = IAmScore.Text + 1
-
-        Else
-            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
-        End If
-        If CheckBox1.CheckState = 1 & CheckBox3.CheckState = 1 Then
-            IAmScore.Text = (IAmScore.Text) + 1
-
-        Else
-            IncorrectAnswers.Text = IncorrectAnswers.Text + 1
         End If
     End Sub
 
