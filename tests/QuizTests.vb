@@ -21,7 +21,7 @@ Public Class QuizTests
     Public Sub SubtractionPassesOnTheTwentiethRightAnswer()
         Dim form = Open("Level1")
         Click(form, "StartButton")
-        For answer = 1 To 19
+        For question = 1 To 19
             AnswerRight(form)
         Next
         CloseTheNextMessage()
@@ -47,8 +47,7 @@ Public Class QuizTests
     Public Sub DivisionScoresTheQuotient()
         Dim form = Open("DivisionLevel1")
         Click(form, "StartButton")
-        Find(form, "UserAnswerTextBox").Text = CStr(CDbl(Read(form, "Label1")) / CDbl(Read(form, "Label3")))
-        Click(form, "ButtonNext")
+        Answer(form, CStr(CDbl(Read(form, "Label1")) / CDbl(Read(form, "Label3"))))
         Assert.Equal("1", Read(form, "IAmScore"))
     End Sub
 

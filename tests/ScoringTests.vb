@@ -8,8 +8,7 @@ Public Class ScoringTests
         Dim answered = 0
         Do
             Dim left = CInt(Read(form, "Label1")), right = CInt(Read(form, "Label3"))
-            Find(form, "UserAnswerTextBox").Text = CStr(left + right)
-            Click(form, "ButtonNext")
+            Answer(form, CStr(left + right))
             answered += 1
             Assert.Equal(CStr(answered), Read(form, "IAmScore"))
             If left >= 10 AndAlso right >= 10 Then Exit Do

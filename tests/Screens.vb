@@ -34,15 +34,19 @@ Public MustInherit Class Screens
         Return Find(form, name).Text
     End Function
 
-    ' Types the hidden correct answer and clicks Next.
-    Protected Shared Sub AnswerRight(form As Form)
-        Find(form, "UserAnswerTextBox").Text = Read(form, "CorrectAnswerTextBox")
+    ' Types an answer and clicks Next.
+    Protected Shared Sub Answer(form As Form, typed As String)
+        Find(form, "UserAnswerTextBox").Text = typed
         Click(form, "ButtonNext")
     End Sub
 
+    ' Types the hidden correct answer.
+    Protected Shared Sub AnswerRight(form As Form)
+        Answer(form, Read(form, "CorrectAnswerTextBox"))
+    End Sub
+
     Protected Shared Sub AnswerWrong(form As Form)
-        Find(form, "UserAnswerTextBox").Text = "wrong"
-        Click(form, "ButtonNext")
+        Answer(form, "wrong")
     End Sub
 
     ' A MsgBox waits for its OK: this closes it from a timer that ticks inside its loop.
