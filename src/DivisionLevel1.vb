@@ -29,7 +29,7 @@ Public Class DivisionLevel1
         Label1.Text = MyRand.Next(0, 10).ToString
         Label3.Text = MyRand.Next(1, 10).ToString
         ' For example, 7 and 2 store "3.5".
-        CorrectAnswerTextBox.Text = CDbl(Label1.Text) / CDbl(Label3.Text)
+        CorrectAnswerTextBox.Text = Math.Round(CDbl(Label1.Text) / CDbl(Label3.Text), 2)
 
         UserAnswerTextBox.Text = ""
 
@@ -44,7 +44,7 @@ Public Class DivisionLevel1
         Label1.Text = MyRand.Next(0, 10).ToString
         ' Next excludes its upper bound, so the divisor is 1 to 9 and never zero.
         Label3.Text = MyRand.Next(1, 10).ToString
-        CorrectAnswerTextBox.Text = CDbl(Label1.Text) / CDbl(Label3.Text)
+        CorrectAnswerTextBox.Text = Math.Round(CDbl(Label1.Text) / CDbl(Label3.Text), 2)
     End Sub
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick

@@ -44,11 +44,13 @@ Public Class QuizTests
     End Sub
 
     <Fact>
-    Public Sub DivisionScoresTheQuotient()
+    Public Sub DivisionScoresTheQuotientRoundedToTwoPlaces()
         Dim form = Open("DivisionLevel1")
         Click(form, "StartButton")
-        Answer(form, CStr(CDbl(Read(form, "Label1")) / CDbl(Read(form, "Label3"))))
-        Assert.Equal("1", Read(form, "IAmScore"))
+        For question = 1 To 19
+            Answer(form, CStr(Math.Round(CDbl(Read(form, "Label1")) / CDbl(Read(form, "Label3")), 2)))
+        Next
+        Assert.Equal("19", Read(form, "IAmScore"))
     End Sub
 
     <Fact>
