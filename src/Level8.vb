@@ -108,6 +108,7 @@ Public Class Level8
         Me.IAmScore.Text = "0"
         Me.IncorrectAnswers.Text = "0"
         Me.TimerTextBox1.Text = "90"
+        Me.StartButton.Enabled = True
         Me.PictureBox1.Hide()
         Me.PictureBox2.Hide()
         Me.PictureBox3.Hide()
