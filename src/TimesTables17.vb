@@ -61,6 +61,7 @@ Public Class TimesTables17
         If IAmScore.Text = "20" Then
             MsgBox("You have destroyed my system you are the greatest please email me with a screen-shot and I will make it harder :) My website link is on the startup page")
             Timer1.Stop()
+            ButtonNext.Enabled = False
         End If
         CorrectAnswerTextBox.Text = (Label1.Text) * (Label3.Text)
         Label1.Text = MyRand.Next(0, 17).ToString
@@ -98,6 +99,7 @@ Public Class TimesTables17
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "90"
+        StartButton.Enabled = True
         PictureBox1.Hide()
         PictureBox2.Hide()
         PictureBox3.Hide()
