@@ -107,7 +107,8 @@ Public Class TimesTables7
 
   
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' Restores the counters, countdown and pictures to their state at load.
+        ' Restores the counters, countdown and pictures to their state at load, and lets a round start again.
+        StartButton.Enabled = True
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "90"
