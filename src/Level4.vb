@@ -149,6 +149,7 @@ Public Class Level4
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "90"
+        StartButton.Enabled = True
 
         PictureBox1.Hide()
         PictureBox2.Hide()

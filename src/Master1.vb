@@ -135,6 +135,7 @@ Public Class Master1
         PictureBox5.Hide()
 
         TimerTextBox1.Text = "90"
+        StartButton.Enabled = True
 
         Label1.Text = MyRand.Next(130, 4000).ToString
         Label3.Text = MyRand.Next(1, 129).ToString

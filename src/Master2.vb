@@ -101,6 +101,7 @@ Public Class Master2
         PictureBox4.Hide()
         PictureBox5.Hide()
         TimerTextBox1.Text = "90"
+        StartButton.Enabled = True
         Label1.Text = MyRand.Next(+385, +7000).ToString
         Label3.Text = MyRand.Next(+1, +383).ToString
         CorrectAnswerTextBox.Text = Label1.Text - Label3.Text

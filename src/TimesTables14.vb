@@ -131,6 +131,7 @@ Public Class TimesTables14
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "90"
+        StartButton.Enabled = True
         PictureBox1.Hide()
         PictureBox2.Hide()
         PictureBox3.Hide()
