@@ -64,5 +64,6 @@ Public Class QuizTests
         Assert.Equal("0", Read(form, "IAmScore"))
         Assert.Equal("0", Read(form, "IncorrectAnswers"))
         Assert.Equal("90", Read(form, "TimerTextBox1"))
+        Assert.True(Find(form, "StartButton").Enabled)
     End Sub
 End Class
