@@ -55,12 +55,12 @@ Public Class Level3
         End If
 
         If IAmScore.Text = "20" Then
-            Dim FSO As Object
+            Dim voice As Object
             Dim PassText As String
 
-            FSO = CreateObject("Sapi.Spvoice")
+            voice = CreateObject("Sapi.Spvoice")
             PassText = "u have passed"
-            FSO.Speak(PassText)
+            voice.Speak(PassText)
             MsgBox("Level complete please go to next level")
             Level4.Show()
             Me.Hide()

@@ -66,15 +66,15 @@ Public Class Master1
 
         If IAmScore.Text = "20" Then
 
-            Dim mm As Object
+            Dim voice As Object
 
             Dim other As String
-            mm = CreateObject("Sapi.Spvoice")
+            voice = CreateObject("Sapi.Spvoice")
 
             other = "u have passed"
 
             ' The speech finishes before the message box appears.
-            mm.Speak(other)
+            voice.Speak(other)
 
             MsgBox("Level complete please go to next level")
 
