@@ -7,7 +7,6 @@ Public Class Level1
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         Dim Sapi As Object
         Dim saywhat As String
-        Dim anothervoice As String
         StartButton.Enabled = False
         ' The texts are compared exactly, so an answer typed as " 7" or "07" counts as wrong.
         If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
@@ -61,7 +60,6 @@ Public Class Level1
 
             saywhat = "u have passed"
 
-            anothervoice = "5"
             ' Speak without flags waits for the speech to end before the message box opens.
             Sapi.Speak(saywhat)
             MsgBox("Level complete please go to next level")

@@ -103,7 +103,6 @@ Public Class Level2
 
             Dim SpeakThis = CreateObject("Sapi.Spvoice")
             Dim StrToSpeak = "u have passed"
-            Dim i = "5"
 
             SpeakThis.Speak(StrToSpeak)
             MsgBox("Level complete please go to next level")

@@ -83,7 +83,6 @@ Public Class Level4
             Dim voice As Object, instruction As String
             voice = CreateObject("Sapi.Spvoice")
             instruction = "u have passed"
-            Dim pause = "5"
             voice.Speak(instruction)
 
             MsgBox("Level complete please go to next level")

@@ -67,9 +67,7 @@ Public Class Level5
             Dim MyVoice As Object
             MyVoice = CreateObject("Sapi.Spvoice")
             Dim Hello As String
-            Dim STEventNumber As String
             Hello = "u have passed"
-            STEventNumber = "5"
 
             MyVoice.Speak(Hello)
 

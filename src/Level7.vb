@@ -61,9 +61,7 @@ Public Class Level7
             obj = CreateObject("Sapi.Spvoice")
 
             Dim Text As String
-            Dim Num As String
             Text = "u have passed"
-            Num = "5"
 
             obj.Speak(Text)
             MsgBox("Level complete please go to next level")
