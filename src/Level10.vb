@@ -54,10 +54,9 @@ Public Class Level10
 
             Timer1.Stop()
 
-            ' The End that follows stops the whole application, so the count never passes 5.
             PracticeMakesPerfect.Show()
 
-            End
+            Me.Hide()
         End If
 
         ' The score rises by one per answer, so this exact match fires once, at 20.

@@ -18,6 +18,17 @@ Public Class QuizTests
     End Sub
 
     <Fact>
+    Public Sub LastSubtractionLevelSendsTheFifthMistakeToPracticeAndKeepsRunning()
+        Dim form = Open("Level10")
+        Click(form, "StartButton")
+        For mistake = 1 To 5
+            AnswerWrong(form)
+        Next
+        Assert.True(My.MyProject.Forms.PracticeMakesPerfect.Visible)
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
     Public Sub SubtractionPassesOnTheTwentiethRightAnswer()
         Dim form = Open("Level1")
         Click(form, "StartButton")
